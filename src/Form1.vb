@@ -15,4 +15,33 @@ Public Class Form1
         Next
     End Sub
 
+    ''' <summary>
+    ''' Items page: looks the item up by id or by name and shows its sprite and its traders.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim item = getItemInfo(TextBox1.Text, TextBox2.Text)
+        If item Is Nothing Then
+            Label3.Text = "No item found."
+            PictureBox1.Image = Nothing
+        Else
+            Label3.Text = item.name & vbCrLf &
+                "Buy from:" & traderLine(item.buyableNPC, item.buyablePrice) & vbCrLf &
+                "Sell to:" & traderLine(item.sellableNPC, item.sellablePrice)
+            PictureBox1.Image = item.sprite
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each trader that the list names, with the price in that trader's fixed slot: Juanito 0,
+    ''' Gaby 1, Flint 2 and Maria 3. A list of {""} names no trader and gives "".
+    ''' </summary>
+    Private Function traderLine(ByVal npcs As String(), ByVal prices As String())
+        Dim traders() As String = {"Juanito", "Gaby", "Flint", "Maria"}
+        Dim line As String = ""
+        For i As Integer = 0 To traders.Length - 1
+            If isInArray(npcs, traders(i)) Then line = line & " " & traders(i) & " " & prices(i)
+        Next
+        Return line
+    End Function
+
 End Class

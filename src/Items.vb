@@ -1475,7 +1475,7 @@ Module Items
         ' falls through to the name search. Once a positive id is given, name is ignored even if
         ' no id matches.
         If id <> "" AndAlso CInt(id) > 0 Then
-            For Each entry In Items.items
+            For Each entry In items
                 ' entry is late-bound, so a String compared with an Integer is compared as
                 ' numbers. "08878" therefore finds the entry with id 8878.
                 If id = entry.id Then
@@ -1486,7 +1486,7 @@ Module Items
                 End If
             Next
         ElseIf name <> "" Then
-            For Each entry In Items.items
+            For Each entry In items
                 ' Both sides are lowercased with the current culture's rules, and the whole name
                 ' must match. "casino coin" finds "Casino coin", but "Casino coin " with a
                 ' trailing space or a partial name like "casino" returns Nothing.
