@@ -44,4 +44,45 @@ Public Class Form1
         Return line
     End Function
 
+    ''' <summary>
+    ''' Pokémon page: shows the entry of that name. Most entries set only name and pos, so the
+    ''' other fields show empty.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim p = getPokemonByName(TextBox3.Text)
+        If p Is Nothing Then
+            Label5.Text = "No Pokémon found."
+            PictureBox2.Image = Nothing
+        Else
+            Label5.Text = "Name: " & p.name & vbCrLf &
+                "Type: " & p.type & vbCrLf &
+                "Description: " & p.description & vbCrLf &
+                "Evolutions: " & joinList(p.evolutions) & vbCrLf &
+                "Moves: " & joinList(p.moves) & vbCrLf &
+                "Abilities: " & joinList(p.abilities) & vbCrLf &
+                "Positions: " & joinList(p.pos)
+            PictureBox2.Image = p.portrait
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Joins the entries that are not empty, so Nothing and {""} both give "".
+    ''' </summary>
+    Private Function joinList(ByVal list As String())
+        If list Is Nothing Then Return ""
+        Return String.Join(", ", list.Where(Function(s) s <> ""))
+    End Function
+
+    ''' <summary>
+    ''' Map page: shows the city's map position.
+    ''' </summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Dim city = getCityByName(TextBox4.Text)
+        If city Is Nothing Then
+            Label7.Text = "No city found."
+        Else
+            Label7.Text = city.name & ": " & city.posX & ", " & city.posY
+        End If
+    End Sub
+
 End Class
