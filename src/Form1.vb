@@ -85,4 +85,60 @@ Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Levels page: the experience for a level, on the Pokémon curve when CheckBox1 is checked.
+    ''' </summary>
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        If CheckBox1.Checked Then
+            Label9.Text = getPokemonExperienceForLevel(TextBox5.Text)
+        Else
+            Label9.Text = getExperienceForLevel(TextBox5.Text)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Levels page: the level that an experience reaches.
+    ''' </summary>
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        If CheckBox1.Checked Then
+            Label11.Text = getPokemonLevelByExperience(TextBox6.Text)
+        Else
+            Label11.Text = getLevelByExperience(TextBox6.Text)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Levels page: the experience from one level to another, its price and its time. The
+    ''' templates' {0:D} takes only an integer type, so the experience is a Long.
+    ''' </summary>
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        Dim exp As Long
+        If CheckBox1.Checked Then
+            exp = getPokemonExperienceForLevel(TextBox8.Text) - getPokemonExperienceForLevel(TextBox7.Text)
+        Else
+            exp = getExperienceForLevel(TextBox8.Text) - getExperienceForLevel(TextBox7.Text)
+        End If
+        Label14.Text = "Experience: " & exp & vbCrLf &
+            "Price: " & Equate(String.Format(price_fromto, exp)) & vbCrLf &
+            "Days: " & Equate(String.Format(time_fromto_day, exp)) & vbCrLf &
+            "Hours: " & Equate(String.Format(time_fromto_hour, exp)) & vbCrLf &
+            "Minutes: " & Equate(String.Format(time_fromto_min, exp))
+    End Sub
+
+    ''' <summary>
+    ''' Days page: the experience and the cents that a number of days brings.
+    ''' </summary>
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Dim days As Integer = TextBox9.Text
+        Label16.Text = "Experience: " & Equate(String.Format(exp_byday, days)) & vbCrLf &
+            "Cents: " & Equate(String.Format(cents_byday, days))
+    End Sub
+
+    ''' <summary>
+    ''' Money page: the value from one unit to another.
+    ''' </summary>
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        Label20.Text = getFormula(TextBox10.Text, ComboBox1.Text, ComboBox2.Text) & " " & ComboBox2.Text
+    End Sub
+
 End Class
