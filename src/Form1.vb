@@ -13,6 +13,8 @@ Public Class Form1
             pb.SizeMode = PictureBoxSizeMode.CenterImage
             TabPage7.Controls.Add(pb)
         Next
+        ComboBox3.Items.AddRange(eggs)
+        ComboBox4.Items.AddRange(boxes)
     End Sub
 
     ''' <summary>
@@ -139,6 +141,28 @@ Public Class Form1
     ''' </summary>
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         Label20.Text = getFormula(TextBox10.Text, ComboBox1.Text, ComboBox2.Text) & " " & ComboBox2.Text
+    End Sub
+
+    ''' <summary>
+    ''' Lists page: shows the chosen egg's sprite in PictureBox10.
+    ''' </summary>
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
+        egg = ComboBox3.SelectedIndex
+        cleanBoxes()
+        DirectCast(TabPage7.Controls("PictureBox10"), PictureBox).Image = My.Resources.getImage(eggs(egg).ToLower)
+    End Sub
+
+    ''' <summary>
+    ''' Lists page: shows the sprites of the chosen box's list in PictureBox10, PictureBox11, … in
+    ''' list order.
+    ''' </summary>
+    Private Sub ComboBox4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox4.SelectedIndexChanged
+        box = ComboBox4.SelectedIndex
+        cleanBoxes()
+        Dim lists()() As String = {box1, box2, box3, box4}
+        For i As Integer = 0 To lists(box).Length - 1
+            DirectCast(TabPage7.Controls("PictureBox" & (10 + i)), PictureBox).Image = My.Resources.getImage(lists(box)(i))
+        Next
     End Sub
 
 End Class
