@@ -15,6 +15,16 @@ Public Class Form1
         Next
         ComboBox3.Items.AddRange(eggs)
         ComboBox4.Items.AddRange(boxes)
+
+        ' Asks the update server (My.Settings.updateUrl) for the newest version and tells of a
+        ' newer one. When the server can't be reached, the program starts with no notice.
+        Try
+            Dim newest As New Version(New Net.WebClient().DownloadString(My.Settings.updateUrl).Trim())
+            If newest > My.Application.Info.Version Then
+                callUpdate(My.Application.Info.Version.ToString(), newest.ToString())
+            End If
+        Catch ex As Net.WebException
+        End Try
     End Sub
 
     ''' <summary>
