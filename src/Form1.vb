@@ -100,12 +100,13 @@ Public Class Form1
     ''' <summary>
     ''' Levels page: the experience for a level, on the Pokémon curve when CheckBox1 is checked.
     ''' </summary>
+    Private Function experienceForLevel(ByVal lv As String)
+        If CheckBox1.Checked Then Return getPokemonExperienceForLevel(lv)
+        Return getExperienceForLevel(lv)
+    End Function
+
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        If CheckBox1.Checked Then
-            Label9.Text = getPokemonExperienceForLevel(TextBox5.Text)
-        Else
-            Label9.Text = getExperienceForLevel(TextBox5.Text)
-        End If
+        Label9.Text = experienceForLevel(TextBox5.Text)
     End Sub
 
     ''' <summary>
@@ -124,12 +125,7 @@ Public Class Form1
     ''' templates' {0:D} takes only an integer type, so the experience is a Long.
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        Dim exp As Long
-        If CheckBox1.Checked Then
-            exp = getPokemonExperienceForLevel(TextBox8.Text) - getPokemonExperienceForLevel(TextBox7.Text)
-        Else
-            exp = getExperienceForLevel(TextBox8.Text) - getExperienceForLevel(TextBox7.Text)
-        End If
+        Dim exp As Long = experienceForLevel(TextBox8.Text) - experienceForLevel(TextBox7.Text)
         Label14.Text = "Experience: " & exp & vbCrLf &
             "Price: " & Equate(String.Format(price_fromto, exp)) & vbCrLf &
             "Days: " & Equate(String.Format(time_fromto_day, exp)) & vbCrLf &
