@@ -935,9 +935,7 @@ Module Items
         entry = New Item
         With entry
             .name = "Amethyst pendant"
-            ' This id is also set on the Squirtle Hull entry added just before. An id lookup stops
-            ' at that earlier entry, so this one is reached only by name.
-            .id = 10251
+            .id = 0
             .buyablePrice = {0, 0, 0}
             .buyableNPC = {""}
             .sellablePrice = {0, 5000, 0}

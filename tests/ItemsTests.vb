@@ -39,6 +39,9 @@ Public Class ItemsTests
         Assert.Equal("Bat wing", getItemInfo("", "BAT WING").name)
         Assert.Null(getItemInfo("", ""))
         Assert.Null(getItemInfo("99999", "bat wing"))
+        For Each entry In Items.items
+            If entry.id > 0 Then Assert.Same(entry, getItemInfo(CStr(entry.id)))
+        Next
     End Sub
 
 End Class
