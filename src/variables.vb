@@ -143,11 +143,8 @@ Module variables
     ''' "3" and "-7 / 2" gives "-3"; a result outside the Int64 range makes Convert.ToInt64 throw.
     ''' </summary>
     Function Equate(ByVal str As String)
-        Dim format As String = "({0})"
-        Dim expression As String
-        expression = String.Format(format, str)
-        Dim dt As DataTable = New DataTable()
-        Return Convert.ToInt64(Fix(dt.Compute(expression, ""))).ToString()
+        Dim expression As String = String.Format("({0})", str)
+        Return Convert.ToInt64(Fix(New DataTable().Compute(expression, ""))).ToString()
     End Function
 
     ''' <summary>
@@ -230,7 +227,7 @@ Module variables
     ''' </summary>
     Function cleanBoxes()
         For i As Integer = 10 To 213
-            Dim pb = Form1.TabControl1.TabPages(6).Controls(Convert.ToString("PictureBox" & i))
+            Dim pb = Form1.TabControl1.TabPages(6).Controls("PictureBox" & i)
             If Not DirectCast(pb, PictureBox).Image Is Nothing Then
                 DirectCast(pb, PictureBox).Image = Nothing
             End If
