@@ -199,11 +199,11 @@ Module variables
     ''' When a separator is given, only the text before its first occurrence is compared. The
     ''' comparison is case-sensitive.
     ''' </summary>
-    Function isInArray2(ByVal s As String(), ByVal value As String, Optional ByVal formatArray As String = "")
+    Function isInArray2(ByVal s As String(), ByVal value As String, Optional ByVal separator As String = "")
         For Each ss As String In s
-            If Not formatArray = "" Then
-                Dim status As String() = Split(ss, formatArray)
-                ss = status(0)
+            If Not separator = "" Then
+                Dim parts As String() = Split(ss, separator)
+                ss = parts(0)
             End If
             If ss = value Then Return True
         Next
