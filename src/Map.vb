@@ -69,10 +69,10 @@ Module Map
         cityList.Add(NewCity)
 
         ' Returns the first match, so if a name were added twice, the earlier entry would win.
-        For Each currentCity As Object In cityList
+        For Each currentCity As City In cityList
             ' Compares case-insensitively, so "pewter" matches "Pewter". A Nothing name throws
             ' here, because ToLower is called on it.
-            If currentCity.name.ToString.ToLower = name.ToLower Then
+            If currentCity.name.ToLower = name.ToLower Then
                 Return currentCity
             End If
         Next

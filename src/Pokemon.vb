@@ -865,8 +865,8 @@ Module Pokemon
             For Each p In pokemons
                 ' Both sides are lowercased with the current culture before comparing. For
                 ' example, "BULBASAUR", "bulbasaur" and "Bulbasaur" all match the first entry.
-                ' Every entry sets name, so ToString is always called on a value.
-                If p.name.ToString.ToLower = (name.ToLower) Then
+                ' Every entry sets name, so ToLower is always called on a value.
+                If p.name.ToLower = name.ToLower Then
                     ' This returns the stored object itself, not a copy. Changing its fields
                     ' changes what every later lookup for this name sees.
                     Return p
